@@ -26,7 +26,7 @@ Public Class WindowTests
         Dim probe As ServerProbe = Nothing
         Using first As Process = Process.Start(Path.Combine(folder, name), """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BrireDex.exe") & """")
             Try
-                Do While Process.GetProcessesByName(name).Length < 2
+                Do While Process.GetProcessesByName(name).Length < 2 AndAlso Not first.HasExited
                     Threading.Thread.Sleep(100)
                 Loop
                 texts = Modal(Sub() probe = Fresh())
