@@ -8,7 +8,7 @@ port=${STATUS_SITE_PORT:-8765}
 dotnet build -v q -nologo src
 dotnet build -v q -nologo stubs/StatusSite
 if ! (exec 3<>"/dev/tcp/127.0.0.1/$port") 2>/dev/null; then
-  mono stubs/StatusSite/bin/Debug/net48/StatusSite.exe "$port" stubs/server_status.txt "${STATUS_SITE_VERSION:-0.5}" &
+  mono stubs/StatusSite/bin/Debug/net48/StatusSite.exe "$port" stubs/server_status.txt &
 fi
 runtime=${TMPDIR:-/tmp}/briredex-runtime
 mkdir -p "$runtime"
