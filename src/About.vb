@@ -58,9 +58,8 @@ Public Class About
         End If
         If picnum = 6 Then
             LogoPictureBox.Image = My.Resources.about6
-            ' After the sixth picture the count drops below 1; later clicks climb back to 1, which
-            ' shows the first picture again.
-            picnum = -1
+            ' After the sixth picture the count starts over, so the next click shows the first one.
+            picnum = 0
         End If
     End Sub
 

@@ -312,6 +312,7 @@ Public Class ServerProbe
                                    ByVal devirginize As Boolean) As Boolean
         Dim streamResponse As Stream = Nothing
         Dim getResultsStreamReader As StreamReader = Nothing
+        Dim responseGetWebSiteData As WebResponse = Nothing
         ' Cleared first so a failed request never leaves the previous reply for ShowResults.
         arrayGetResult = Nothing
         Try
@@ -321,8 +322,7 @@ Public Class ServerProbe
             ' Connect timeout is 3 s and read timeout 3.5 s, which keeps the blocking UI-thread
             ' call shorter than the shortest polling interval.
             requestGetWebSiteData.Timeout = 3000
-            Dim responseGetWebSiteData As WebResponse = _
-                requestGetWebSiteData.GetResponse()
+            responseGetWebSiteData = requestGetWebSiteData.GetResponse()
             streamResponse = responseGetWebSiteData.GetResponseStream()
             streamResponse.ReadTimeout = 3500
             getResultsStreamReader = New StreamReader(streamResponse)
@@ -368,6 +368,11 @@ Public Class ServerProbe
             ' Executed checks for this text to tell a failed registration from a refused one.
             Server_IPadress.Text = "ERROR"
             Return False
+        Finally
+            ' Also closed on a short reply or an error, so no tick keeps its connection open.
+            If getResultsStreamReader IsNot Nothing Then getResultsStreamReader.Close()
+            If streamResponse IsNot Nothing Then streamResponse.Close()
+            If responseGetWebSiteData IsNot Nothing Then responseGetWebSiteData.Close()
         End Try
     End Function
 

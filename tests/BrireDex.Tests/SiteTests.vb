@@ -113,10 +113,16 @@ Public Class SiteTests
         File.WriteAllLines(DataFile, {"HLDS|7|16|1|stalkyard", "B2SV|1|12|4|cabal", "F22L|0|16|0|desert"})
         Raise(probe.UberTimer, "OnTick")
         Assert.Equal({"7", "1", "16", "stalkyard"}, Row(probe, "HLDS"))
-        ' A reply of fewer than 17 fields leaves the boxes as they were.
+        ' Replies of fewer than 17 fields leave the boxes as they were, and free their connection
+        ' for the next tick.
         File.WriteAllLines(DataFile, {"HLDS|9|16"})
         Raise(probe.UberTimer, "OnTick")
         Assert.Equal({"7", "1", "16", "stalkyard"}, Row(probe, "HLDS"))
+        Raise(probe.UberTimer, "OnTick")
+        File.WriteAllLines(DataFile, {"HLDS|8|16|0|crossfire"})
+        Raise(probe.UberTimer, "OnTick")
+        Assert.Equal({"8", "0", "16", "crossfire"}, Row(probe, "HLDS"))
+        Assert.Equal("127.0.0.1", probe.Server_IPadress.Text)
     End Sub
 
     <Fact> Public Sub IntervalGrowsWithTheOnlineCountInStepsOf100()

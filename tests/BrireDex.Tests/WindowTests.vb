@@ -86,9 +86,8 @@ Public Class WindowTests
         Assert.Equal("1234-5678-9012-3456", uid)
         Assert.Equal(New Point(40, 50), moved)
         Assert.True(probe.Visible)
-        ' The first click shows the first picture again; after the sixth, one click is spent
-        ' before the first picture comes back.
-        Dim pictures() As String = {"about", "about", "about2", "about3", "about4", "about5", "about6", "about6", "about"}
+        ' The first click shows the first picture again; the click after the sixth starts over.
+        Dim pictures() As String = {"about", "about", "about2", "about3", "about4", "about5", "about6", "about", "about2"}
         Assert.Equal(pictures.Select(Function(n) DirectCast(Global.BrireDex.My.Resources.ResourceManager.GetObject(n), Bitmap).GetPixel(0, 0)), shades)
     End Sub
 
