@@ -25,10 +25,9 @@ Public Class ServerProbe
 
 
     ''' <summary>
-    ''' This runs on Shown, not Load. Application.Exit does not end this sub, so the lines after it
-    ''' still run.
+    ''' Application.Exit does not end this sub, so the lines after it still run.
     ''' </summary>
-    Private Sub ServerProbe_Load(ByVal sender As System.Object, _
+    Private Sub ServerProbe_Shown(ByVal sender As System.Object, _
                                  ByVal e As System.EventArgs) _
     Handles MyBase.Shown
         Try
