@@ -135,9 +135,9 @@ Public Class ServerProbe
         Try
             ' The current process is included in the list, so more than one match means another
             ' copy is running.
-            Dim prBlast() As Process = _
+            Dim sameNameProcesses() As Process = _
             Process.GetProcessesByName(Process.GetCurrentProcess.ProcessName)
-            If prBlast.Length > 1 Then
+            If sameNameProcesses.Length > 1 Then
                 Return True ' Multiple instance detected
             End If
         Catch
