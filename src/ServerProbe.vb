@@ -335,7 +335,7 @@ Public Class ServerProbe
                 responseGetWebSiteData.Close()
                 ' Registration replies are "address|OK|count" or "KO|VERSION". A reply without a
                 ' pipe makes str(1) throw, and the catch then shows ERROR.
-                If str(1).ToString.Trim = "OK" Then
+                If str(1).Trim = "OK" Then
                     Server_IPadress.Text = str(0) 'Get user IP address
                     OnlineCount.Text = str(2) 'How many users are currently online
                     Return True
