@@ -3,7 +3,7 @@ Imports System.Net
 Imports System.Net.Sockets
 
 ''' <summary>
-''' The START, polling and EXIT jobs against the status-website stand-in from stubs/, which each
+''' START, polling and EXIT against the status-website stand-in from stubs/, which each
 ''' test starts on 127.0.0.1 and reaches through the default proxy, as http_proxy does for the
 ''' program.
 ''' </summary>
