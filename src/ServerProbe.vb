@@ -28,7 +28,7 @@ Public Class ServerProbe
     ''' Application.Exit does not end this sub, so the lines after it still run.
     ''' </summary>
     Private Sub ServerProbe_Shown(ByVal sender As System.Object, _
-                                 ByVal e As System.EventArgs) _
+                                  ByVal e As System.EventArgs) _
     Handles MyBase.Shown
         Try
             If CheckAppMultiInstance() Then
