@@ -1,7 +1,3 @@
-Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
-
 ''' <summary>
 ''' START, polling and EXIT against the status-website stand-in from stubs/, which each
 ''' test starts on 127.0.0.1 and reaches through the default proxy, as http_proxy does for the

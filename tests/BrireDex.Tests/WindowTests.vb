@@ -1,5 +1,3 @@
-Imports System.IO
-
 Public Class WindowTests
     Private ReadOnly Games() As String = {"HLDS", "H2DS", "B2SV", "F22L"}
 
